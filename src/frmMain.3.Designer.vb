@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RiduciNellareaDiNotificaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InformazioniSuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RequisitiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VaiAlSitoDiMilaZoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AggiornaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripImpostazioni As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RiavviaSmartTunerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EsciDaSmartTunerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BarreDegliStrumentiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarraDiStatoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StazioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarraDegliStrumentiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NascondiMenuClassiciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListaStazioni1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VaiA1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExtraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TelevisioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LaBachecaDiMilaZoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreferitiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrganizzaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Elemento1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Elemento2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Elemento3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Elemento4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Elemento5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TESTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
