@@ -11,7 +11,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Base portal address. Every station address is built as this plus "stazione=" and a name.
     ''' </summary>
-    Dim IndirizzoIniziale As String
+    Dim IndirizzoIniziale As String = "http://www.tuner-help.example/radio/?"
 
     Private Sub RiduciNellareaDiNotificaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RiduciNellareaDiNotificaToolStripMenuItem.Click
         Me.Hide()
@@ -204,6 +204,7 @@ Partial Public Class frmMain
         Areadinotifica.Enabled = False
         frmSceltaStazione.tipo.Text = 1
         frmSceltaStazione.ShowDialog()
+        Areadinotifica.Enabled = True
     End Sub
 
     Private Sub RiavviaSmartTunerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RiavviaSmartTunerToolStripMenuItem.Click
@@ -291,31 +292,31 @@ Partial Public Class frmMain
         WebBrowser1.GoForward()
     End Sub
 
-    Private Sub OrganizzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrganizzaToolStripMenuItem.Click
+    Private Sub OrganizzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrganizzaToolStripMenuItem.Click, ToolStripMenuItem25.Click
         frmPreferiti.ShowDialog()
     End Sub
 
-    Private Sub Elemento1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento1ToolStripMenuItem.Click
+    Private Sub Elemento1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento1ToolStripMenuItem.Click, ToolStripMenuItem27.Click
         ' Favourite slots are Indirizzo1 to Indirizzo5 under the Preferiti section, and an empty
         ' slot gives "stazione=" with no name. The suffix is the one last computed by another
         ' handler, not read from settings here.
         WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Preferiti", "Indirizzo1", "") & light)
     End Sub
 
-    Private Sub Elemento2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento2ToolStripMenuItem.Click
+    Private Sub Elemento2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento2ToolStripMenuItem.Click, ToolStripMenuItem28.Click
         WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Preferiti", "Indirizzo2", "") & light)
     End Sub
 
-    Private Sub Elemento3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento3ToolStripMenuItem.Click
+    Private Sub Elemento3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento3ToolStripMenuItem.Click, ToolStripMenuItem29.Click
         WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Preferiti", "Indirizzo3", "") & light)
     End Sub
 
-    Private Sub Elemento4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento4ToolStripMenuItem.Click
+    Private Sub Elemento4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento4ToolStripMenuItem.Click, ToolStripMenuItem30.Click
         WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Preferiti", "Indirizzo4", "") & light)
 
     End Sub
 
-    Private Sub Elemento5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento5ToolStripMenuItem.Click
+    Private Sub Elemento5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elemento5ToolStripMenuItem.Click, ToolStripMenuItem31.Click
         WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Preferiti", "Indirizzo5", "") & light)
 
     End Sub
@@ -351,7 +352,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub SegnalaProblemiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SegnalaProblemiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SegnalaProblemiToolStripMenuItem.Click, SegnalaProblemaToolStripMenuItem.Click
         System.Diagnostics.Process.Start("mailto:contatti@tuner-help.example")
     End Sub
 
@@ -419,7 +420,7 @@ Partial Public Class frmMain
         System.Diagnostics.Process.Start("http://www.skylife.it")
     End Sub
 
-    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' The icon is made visible before hiding, so the minimised window can still be reached
         ' from the notification area.
         If Me.WindowState = FormWindowState.Minimized Then
@@ -437,7 +438,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ScegliPerGenereToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScegliPerGenereToolStripMenuItem1.Click, ScegliPerGenereToolStripMenuItem2.Click
+    Private Sub ScegliPerGenereToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScegliPerGenereToolStripMenuItem1.Click, ScegliPerGenereToolStripMenuItem2.Click, ScegliPerGenereToolStripMenuItem.Click, ScegliPerGenereToolStripMenuItem3.Click
         frmSceltaStazione.tipo.Text = 1
         ' genere is passed as text, "1" here and "2" for the other selections, together with tipo
         ' 1.

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -1172,4 +1185,50 @@ Partial Class frmMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents DigitalSatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EconomiaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElencoSitiWebRadiofoniciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElencoTelefonicoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuidaTVDiSKYLifeitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuidaTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IlCorriereDellaSeraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IlSole24OreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImpostazioniToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents La7itToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LaGazzettaDelloSportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LaRepubblicaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MTVitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MediasetitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeteoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeteoitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewsQuotidianiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PROVA2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PROVAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PagineBiancheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PagineGialleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RaiNews24ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RaiitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScegliPerGenereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SegnalaProblemaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SegnalaProblemiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SitiWebConsigliatiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SkyTg24ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TEST2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
 End Class

@@ -115,7 +115,7 @@ Partial Public Class frmMain
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A missing ModalitaUltimaStazione marks a first start. The first-start dialog runs
         ' modally, then UltimaStazione is seeded with IndirizzoIniziale so mode 2 has an address
         ' before any navigation.
@@ -305,7 +305,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmMain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The address is stored only when no load is in progress, so a half-loaded page does not
         ' replace the last one. The tray icon is hidden only in that same case.
         If WebBrowser1.IsBusy = False Then
