@@ -160,41 +160,51 @@ Namespace Mono.WebKit
         End Property
 
         ''' <summary>
-        ''' Fetches the address on a worker thread; every event goes back to the UI thread.
+        ''' Loads an address: LoadStarted on the UI thread once Navigate has returned, the fetch on a
+        ''' worker thread, then the other events back on the UI thread. A load overtaken by a newer
+        ''' one raises nothing more.
         ''' </summary>
         Private Sub Carica(ByVal url As String)
             Dim numero As Integer = Threading.Interlocked.Increment(caricamento)
-            Threading.ThreadPool.QueueUserWorkItem(
+            controllo.BeginInvoke(
                 Sub()
+                    If numero <> caricamento Then Exit Sub
                     Dim avvio As New LoadStartedEventArgs(url, "")
-                    controllo.Invoke(Sub() If numero = caricamento Then RaiseEvent LoadStarted(Me, avvio))
-                    If avvio.Cancel Then Exit Sub
-                    Dim pagina As String
-                    Dim indirizzo As String = url
-                    Try
-                        If url = "about:blank" Then
-                            pagina = ""
-                        ElseIf url.StartsWith("file:") Then
-                            pagina = System.IO.File.ReadAllText(New Uri(url).LocalPath)
-                        Else
-                            pagina = New System.Net.WebClient().DownloadString(url)
-                        End If
-                    Catch ex As System.Exception
-                        indirizzo = "res://shdoclc.dll/navcancl.htm#" & url
-                        pagina = "<html><head><title>Impossibile visualizzare la pagina</title></head><body>" & ex.Message & "</body></html>"
-                    End Try
-                    Dim titolo As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(pagina, "<title>(.*?)</title>", Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline)
-                    controllo.BeginInvoke(
-                        Sub()
-                            If numero <> caricamento Then Exit Sub
-                            If indirizzo <> url Then storia(posizione) = indirizzo
-                            documento.Url = indirizzo
-                            documento.Title = Net.WebUtility.HtmlDecode(titolo.Groups(1).Value.Trim())
-                            RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(indirizzo))
-                            RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs(100, 100))
-                            RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(indirizzo))
-                        End Sub)
+                    RaiseEvent LoadStarted(Me, avvio)
+                    If Not avvio.Cancel Then Threading.ThreadPool.QueueUserWorkItem(Sub() Scarica(numero, url))
                 End Sub)
+        End Sub
+
+        Private Sub Scarica(ByVal numero As Integer, ByVal url As String)
+            Dim pagina As String
+            Dim indirizzo As String = url
+            Try
+                If url = "about:blank" Then
+                    pagina = ""
+                ElseIf url.StartsWith("file:") Then
+                    pagina = System.IO.File.ReadAllText(New Uri(url).LocalPath)
+                Else
+                    pagina = New System.Net.WebClient().DownloadString(url)
+                End If
+            Catch ex As System.Exception
+                indirizzo = "res://shdoclc.dll/navcancl.htm#" & url
+                pagina = "<html><head><title>Impossibile visualizzare la pagina</title></head><body>" & ex.Message & "</body></html>"
+            End Try
+            Dim titolo As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(pagina, "<title>(.*?)</title>", Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline)
+            Try
+                controllo.BeginInvoke(
+                    Sub()
+                        If numero <> caricamento Then Exit Sub
+                        If indirizzo <> url Then storia(posizione) = indirizzo
+                        documento.Url = indirizzo
+                        documento.Title = Net.WebUtility.HtmlDecode(titolo.Groups(1).Value.Trim())
+                        RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(indirizzo))
+                        RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs(100, 100))
+                        RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(indirizzo))
+                    End Sub)
+            Catch ex As InvalidOperationException
+                ' The control has been closed meanwhile: there is no one left to tell.
+            End Try
         End Sub
 
         Public Event LoadStarted As LoadStartedEventHandler
