@@ -10,7 +10,7 @@ Friend Module Programma
     ''' <summary>
     ''' The lines the stand-in server has written: the request lines it has received.
     ''' </summary>
-    Friend richieste As New List(Of String)
+    Private registro As New List(Of String)
     Friend Const Portale As String = "http://www.tuner-help.example/radio/?"
 
     ''' <summary>
@@ -37,13 +37,13 @@ Friend Module Programma
         server = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(cartella, "portale.exe") & """ " & porta) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler server.OutputDataReceived,
             Sub(s, e)
-                SyncLock richieste
-                    richieste.Add(e.Data)
+                SyncLock registro
+                    registro.Add(e.Data)
                 End SyncLock
             End Sub
         server.BeginOutputReadLine()
         ' Its first line says that it is listening.
-        Threading.SpinWait.SpinUntil(Function() richieste.Count > 0, 10000)
+        Threading.SpinWait.SpinUntil(Function() registro.Count > 0, 10000)
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & porta)
         Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
         Dim copiati As New List(Of String)
@@ -143,5 +143,34 @@ Friend Module Programma
     Friend Sub Quando(Of T As Form)(ByVal azione As Action(Of T))
         Quando(Function(f) TypeOf f Is T, Sub(f) azione(CType(f, T)))
     End Sub
+
+    ''' <summary>
+    ''' Raises an event of a control as the user's action would, through its own On... method.
+    ''' </summary>
+    Friend Sub Solleva(ByVal oggetto As Object, ByVal metodo As String, ByVal argomento As EventArgs)
+        Dim tipo As Type = oggetto.GetType()
+        Do While tipo.GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly) Is Nothing
+            tipo = tipo.BaseType
+        Loop
+        tipo.GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly).Invoke(oggetto, {argomento})
+    End Sub
+
+    ''' <summary>
+    ''' Plays a station as the user does: its number in the "N°:" box, then "Vai".
+    ''' </summary>
+    Friend Sub Vai(ByVal principale As Global.TorveLin.frmMain, ByVal numero As String)
+        principale.ToolStripTextBox1.Text = numero
+        principale.ToolStripButton2.PerformClick()
+        AttendiPagina(principale.WebBrowser1, "stazione=" & numero)
+    End Sub
+
+    ''' <summary>
+    ''' How many requests the stand-in server has received for an address containing parte.
+    ''' </summary>
+    Friend Function Richieste(ByVal parte As String) As Integer
+        SyncLock registro
+            Return registro.Where(Function(r) r IsNot Nothing AndAlso r.Contains(parte)).Count
+        End SyncLock
+    End Function
 
 End Module
