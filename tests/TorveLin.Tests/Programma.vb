@@ -11,6 +11,10 @@ Friend Module Programma
     ''' The lines the stand-in server has written: the request lines it has received.
     ''' </summary>
     Private registro As New List(Of String)
+    ''' <summary>
+    ''' What went wrong while a test was answering a dialog.
+    ''' </summary>
+    Private erroreNelDialogo As Exception
     Friend Const Portale As String = "http://www.tuner-help.example/radio/?"
 
     ''' <summary>
@@ -75,7 +79,9 @@ Friend Module Programma
         Dim filo As New Threading.Thread(
             Sub()
                 Try
+                    erroreNelDialogo = Nothing
                     prova()
+                    If erroreNelDialogo IsNot Nothing Then errore = erroreNelDialogo
                 Catch ex As Exception
                     errore = ex
                 Finally
@@ -135,7 +141,13 @@ Friend Module Programma
                 Dim modulo As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso adatto(f))
                 If modulo Is Nothing Then Exit Sub
                 orologio.Dispose()
-                azione(modulo)
+                Try
+                    azione(modulo)
+                Catch ex As Exception
+                    ' Left to the modal loop, it would stop the test behind an error dialog.
+                    erroreNelDialogo = ex
+                    modulo.Close()
+                End Try
             End Sub
         orologio.Start()
     End Sub
