@@ -52,11 +52,8 @@ Friend Module Programma
         Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
         Dim copiati As New List(Of String)
         For Each nome As String In {"avviso1.htm", "stazioni.txt"}
-            Dim destinazione As String = IO.Path.Combine(Application.StartupPath, nome)
-            If Not IO.File.Exists(destinazione) Then
-                IO.File.Copy(IO.Path.Combine(cartella, nome), destinazione)
-                copiati.Add(destinazione)
-            End If
+            copiati.Add(IO.Path.Combine(Application.StartupPath, nome))
+            IO.File.Copy(IO.Path.Combine(cartella, nome), copiati.Last(), True)
         Next
         AddHandler AppDomain.CurrentDomain.DomainUnload,
             Sub()
