@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds everything and runs the tests. Where there is no display, under an Xvfb of their own:
 # Xvfb picks a free display number itself (-displayfd) and takes local clients without xauth,
-# whose entries are keyed by the host name (xvfb-run's fail when the name changes after boot).
+# whose entries are keyed by the host name (xvfb-run's were seen refused once the name changed).
 set -u
 cd "$(dirname "$0")/.."
 if [ -z "${DISPLAY:-}" ]; then
