@@ -80,7 +80,7 @@ Partial Public Class frmMain
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
         ' tipo is set on the default instance before ShowDialog, which blocks until the dialog
-        ' closes. Here only tipo is set; genere is left as that instance last had it.
+        ' closes. Here only tipo is set; genere was cleared when the chooser last closed.
         frmSceltaStazione.tipo.Text = 1
         frmSceltaStazione.ShowDialog()
     End Sub

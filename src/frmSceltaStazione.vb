@@ -34,6 +34,13 @@ Public Class frmSceltaStazione
         End If
     End Sub
 
+    ''' <summary>
+    ''' genere is cleared once the chooser closes, so a caller that sets only tipo gets all stations.
+    ''' </summary>
+    Private Sub frmSceltaStazione_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        genere.Text = ""
+    End Sub
+
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Riempi(ListBox1.Text)
     End Sub

@@ -25,6 +25,10 @@ Public Class StazioniTest
     Public Sub TutteLeStazioni()
         Esegui(Sub()
                    Dim principale = Avvia("ModalitaUltimaStazione", "1", "Connessione", "0")
+                   ' A genre chosen first must not narrow the later lists of all stations.
+                   Scegli("Jazz", "15 - Jazz Notte")
+                   principale.ScegliPerGenereToolStripMenuItem.PerformClick()
+                   AttendiPagina(principale.WebBrowser1, Portale & "stazione=15")
                    For Each voce As ToolStripItem In {principale.ListaStazioniToolStripMenuItem, principale.VisualizzaTutteLeStazioniToolStripMenuItem, principale.ToolStripMenuItem9}
                        Scegli(Nothing, "47 - Notizie 24")
                        voce.PerformClick()
