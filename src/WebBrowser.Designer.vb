@@ -166,7 +166,9 @@ Private Sub InitializeComponent()
         '
         'WebBrowser1
         '
+        Me.WebBrowser1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.WebBrowser1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.WebBrowser1.IsWebBrowserContextMenuEnabled = False
         Me.WebBrowser1.Location = New System.Drawing.Point(0, 25)
         Me.WebBrowser1.MinimumSize = New System.Drawing.Size(20, 20)
         Me.WebBrowser1.Name = "WebBrowser1"

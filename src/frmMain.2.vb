@@ -50,7 +50,7 @@ Partial Public Class frmMain
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         ' GetSetting returns text, and comparing it with 1 converts it to a number. A stored "1"
         ' selects the light page; any other number leaves the suffix empty.
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         Else : light = ""
         End If
@@ -174,7 +174,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         Else : light = ""
         End If
@@ -214,7 +214,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub HomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem.Click
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         Else : light = ""
         End If

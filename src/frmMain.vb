@@ -243,7 +243,7 @@ Partial Public Class frmMain
         End If
         ' These tests compare a stored string with a number, so the setting is converted to a
         ' number before comparing.
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 1 Then
@@ -322,7 +322,7 @@ Partial Public Class frmMain
         ' This handler repeats the logic of HomeToolStripMenuItem1_Click, and the two must change
         ' together. light is reset here, so a changed Connessione setting takes effect. Unlike
         ' Load, mode 2 here navigates to UltimaStazione as stored, even when it is about:blank.
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         Else
             light = ""
@@ -340,7 +340,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub HomeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem1.Click
-        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "") = 1 Then
+        If GetSetting("SmartTuner", "Impostazioni", "Connessione", "0") = 1 Then
             light = "&light=1"
         Else
             light = ""
@@ -391,7 +391,8 @@ Partial Public Class frmMain
             ' The timeout is in milliseconds; the system applies its own minimum display time.
             NotifyIcon1.ShowBalloonTip(5)
         End If
-        NotifyIcon1.Text = WebBrowser1.DocumentTitle & " - SmartTuner"
+        ' The icon's text holds at most 63 characters, so the title is cut to 50.
+        NotifyIcon1.Text = Strings.Left(WebBrowser1.DocumentTitle, 50) & " - SmartTuner"
     End Sub
 
     Private Sub InformazioniSuToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformazioniSuToolStripMenuItem.Click

@@ -549,14 +549,16 @@ Public Class frmPreferiti
         ' Only a Labeltest text other than "<Nome Stazione>" is stored as the slot's address. If
         ' it is still that text, nothing is saved for this slot.
         If Labeltest.Text <> "<Nome Stazione>" Then
-            SaveSetting("SmartTuner", "Preferiti", "Indirizzo1", Labeltest.Text)
-            ' InputBox returns "" when cancelled. That "" is saved as the name and is not "0", so
-            ' the slot stays filled with a blank name in both the dialog and the menus.
+            ' InputBox returns "" when cancelled: then neither the address nor a name is saved, and
+            ' the slot stays as it was.
             Label12.Text = InputBox("Nome della stazione:", "Inserisci il nome della stazione", "Preferito1")
-            SaveSetting("SmartTuner", "Preferiti", "Elemento1", Label12.Text)
+            If Label12.Text <> "" Then
+                SaveSetting("SmartTuner", "Preferiti", "Indirizzo1", Labeltest.Text)
+                SaveSetting("SmartTuner", "Preferiti", "Elemento1", Label12.Text)
+            End If
         End If
         ' Labeltest is reset so the next change cannot pick up this click's address.
-        Labeltest.Text = "<Numero preferito>"
+        Labeltest.Text = "<Nome Stazione>"
     End Sub
 
     ''' <summary>
@@ -566,9 +568,11 @@ Public Class frmPreferiti
         frmSceltaStazione.tipo.Text = 3
         frmSceltaStazione.ShowDialog()
         If Labeltest.Text <> "<Nome Stazione>" Then
-            SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", Labeltest.Text)
             Label12.Text = InputBox("Nome della stazione:", "Inserisci il nome della stazione", "Preferito2")
-            SaveSetting("SmartTuner", "Preferiti", "Elemento2", Label12.Text)
+            If Label12.Text <> "" Then
+                SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", Labeltest.Text)
+                SaveSetting("SmartTuner", "Preferiti", "Elemento2", Label12.Text)
+            End If
         End If
         Labeltest.Text = "<Nome Stazione>"
     End Sub
@@ -577,9 +581,11 @@ Public Class frmPreferiti
         frmSceltaStazione.tipo.Text = 3
         frmSceltaStazione.ShowDialog()
         If Labeltest.Text <> "<Nome Stazione>" Then
-            SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", Labeltest.Text)
             Label12.Text = InputBox("Nome della stazione:", "Inserisci il nome della stazione", "Preferito3")
-            SaveSetting("SmartTuner", "Preferiti", "Elemento3", Label12.Text)
+            If Label12.Text <> "" Then
+                SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", Labeltest.Text)
+                SaveSetting("SmartTuner", "Preferiti", "Elemento3", Label12.Text)
+            End If
         End If
         Labeltest.Text = "<Nome Stazione>"
     End Sub
@@ -588,9 +594,11 @@ Public Class frmPreferiti
         frmSceltaStazione.tipo.Text = 3
         frmSceltaStazione.ShowDialog()
         If Labeltest.Text <> "<Nome Stazione>" Then
-            SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", Labeltest.Text)
             Label12.Text = InputBox("Nome della stazione:", "Inserisci il nome della stazione", "Preferito4")
-            SaveSetting("SmartTuner", "Preferiti", "Elemento4", Label12.Text)
+            If Label12.Text <> "" Then
+                SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", Labeltest.Text)
+                SaveSetting("SmartTuner", "Preferiti", "Elemento4", Label12.Text)
+            End If
         End If
         Labeltest.Text = "<Nome Stazione>"
     End Sub
@@ -599,9 +607,11 @@ Public Class frmPreferiti
         frmSceltaStazione.tipo.Text = 3
         frmSceltaStazione.ShowDialog()
         If Labeltest.Text <> "<Nome Stazione>" Then
-            SaveSetting("SmartTuner", "Preferiti", "Indirizzo5", Labeltest.Text)
             Label12.Text = InputBox("Nome della stazione:", "Inserisci il nome della stazione", "Preferito5")
-            SaveSetting("SmartTuner", "Preferiti", "Elemento5", Label12.Text)
+            If Label12.Text <> "" Then
+                SaveSetting("SmartTuner", "Preferiti", "Indirizzo5", Labeltest.Text)
+                SaveSetting("SmartTuner", "Preferiti", "Elemento5", Label12.Text)
+            End If
         End If
         Labeltest.Text = "<Nome Stazione>"
     End Sub

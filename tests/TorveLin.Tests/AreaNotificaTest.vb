@@ -36,6 +36,10 @@ Public Class AreaNotificaTest
                    Vai(principale, "21")
                    Assert.Equal("Stai ascoltando:WebRadio Live - Stazione 21", fumetto)
                    Assert.Equal("WebRadio Live - Stazione 21 - SmartTuner", principale.NotifyIcon1.Text)
+                   ' A longer title is cut to fit the icon's 63 characters.
+                   principale.WebBrowser1.Navigate("http://www.tuner-help.example/st/help/stazioni-preferite-e-impostazioni.htm")
+                   AttendiPagina(principale.WebBrowser1, "impostazioni.htm")
+                   Assert.Equal("SmartTuner Help - /st/help/stazioni-preferite-e-im - SmartTuner", principale.NotifyIcon1.Text)
                    SaveSetting("SmartTuner", "Impostazioni", "Ballon", "0")
                    Vai(principale, "15")
                    Assert.NotEqual("Stai ascoltando:WebRadio Live - Stazione 15", fumetto)

@@ -24,6 +24,10 @@ Public Class NavigazioneTest
                    SaveSetting("SmartTuner", "Impostazioni", "Connessione", "1")
                    principale.ToolStripHome.PerformClick()
                    AttendiPagina(principale.WebBrowser1, Portale & "&light=1")
+                   ' A Connessione never saved counts as "0".
+                   DeleteSetting("SmartTuner", "Impostazioni", "Connessione")
+                   principale.ToolStripMenuItem11.PerformClick()
+                   AttendiPagina(principale.WebBrowser1, Portale)
                End Sub)
     End Sub
 
