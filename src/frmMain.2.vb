@@ -1,7 +1,6 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Dim s As String
     ''' <summary>
     ''' Query suffix, either "&amp;light=1" or empty. Only the start, home and go handlers recompute
     ''' it. The favourite items append whatever value it last held. Before any recompute it is
@@ -59,7 +58,7 @@ Partial Public Class frmMain
         ' carry the same logic, so a change to one belongs in both.
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 1 Then WebBrowser1.Navigate(IndirizzoIniziale & light)
         ' Mode 2 reopens the saved full address as it is, without the light suffix.
-        If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then s = GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "") : WebBrowser1.Navigate(s)
+        If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then WebBrowser1.Navigate(GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", ""))
         ' "stazione=" is appended straight to the base address, so the base must already end where
         ' a query parameter can start. With a base ending in "?" and a stored station "abc", the
         ' result is the base plus "stazione=abc&light=1".
@@ -220,7 +219,7 @@ Partial Public Class frmMain
         End If
         ' Same three start modes as ToolStripMenuItem11_Click; keep both in step.
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 1 Then WebBrowser1.Navigate(IndirizzoIniziale & light)
-        If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then s = GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "") : WebBrowser1.Navigate(s)
+        If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then WebBrowser1.Navigate(GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", ""))
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 3 Then WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Impostazioni", "StazioneIniziale", "") & light)
     End Sub
 

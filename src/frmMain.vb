@@ -255,8 +255,7 @@ Partial Public Class frmMain
             If GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "") = "about:blank" Then
                 SaveSetting("SmartTuner", "Impostazioni", "UltimaStazione", IndirizzoIniziale)
             End If
-            s = GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "")
-            WebBrowser1.Navigate(s)
+            WebBrowser1.Navigate(GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", ""))
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 3 Then
             ' For example, with StazioneIniziale "12" and Connessione 1 the address is
@@ -331,8 +330,7 @@ Partial Public Class frmMain
             WebBrowser1.Navigate(IndirizzoIniziale & light)
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then
-            s = GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "")
-            WebBrowser1.Navigate(s)
+            WebBrowser1.Navigate(GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", ""))
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 3 Then
             WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Impostazioni", "StazioneIniziale", "") & light)
@@ -349,8 +347,7 @@ Partial Public Class frmMain
             WebBrowser1.Navigate(IndirizzoIniziale & light)
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 2 Then
-            s = GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", "")
-            WebBrowser1.Navigate(s)
+            WebBrowser1.Navigate(GetSetting("SmartTuner", "Impostazioni", "UltimaStazione", ""))
         End If
         If GetSetting("SmartTuner", "Impostazioni", "ModalitaUltimaStazione", "") = 3 Then
             WebBrowser1.Navigate(IndirizzoIniziale & "stazione=" & GetSetting("SmartTuner", "Impostazioni", "StazioneIniziale", "") & light)
