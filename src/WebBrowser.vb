@@ -1,27 +1,23 @@
 Public Class WebBrowser
-    ''' <summary>
-    ''' The Handles clause wires this to the back button; the method name does not match the control
-    ''' it serves.
-    ''' </summary>
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripIndietro.Click
+    Private Sub ToolStripIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripIndietro.Click
         ' GoBack returns False without navigating when there is no history, so a click before the
         ' first tick has no effect.
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAvanti.Click
+    Private Sub ToolStripAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAvanti.Click
         WebBrowser1.GoForward()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAggiorna.Click
+    Private Sub ToolStripAggiorna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAggiorna.Click
         WebBrowser1.Refresh()
     End Sub
 
-    Private Sub IndietroToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndietroToolStripMenuItem.Click
+    Private Sub IndietroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndietroToolStripMenuItem.Click
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub AvantiToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvantiToolStripMenuItem.Click
+    Private Sub AvantiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvantiToolStripMenuItem.Click
         WebBrowser1.GoForward()
     End Sub
 
@@ -41,7 +37,7 @@ Public Class WebBrowser
     ''' <summary>
     ''' This handles ToolStripButton1, the online help button.
     ''' </summary>
-    Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         WebBrowser1.Navigate("http://www.tunerhelp.example/st/help/home.htm")
     End Sub
 

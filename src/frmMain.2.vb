@@ -272,7 +272,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub VisualizzaMenuClassiciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NascondiMenuClassiciToolStripMenuItem.Click
+    Private Sub NascondiMenuClassiciToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NascondiMenuClassiciToolStripMenuItem.Click
     End Sub
 
     Private Sub VaiA1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VaiA1ToolStripMenuItem.Click
