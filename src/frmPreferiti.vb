@@ -8,8 +8,8 @@ Public Class frmPreferiti
     ''' Scratch storage shared by all the move handlers. Each handler fills it and uses it within a
     ''' single click.
     ''' </summary>
-    Dim comodo As String
-    Dim comodo1 As String
+    Dim comodoElemento As String
+    Dim comodoIndirizzo As String
     ''' <summary>
     ''' OK_Button is also the form's CancelButton, so Esc runs this handler as well.
     ''' </summary>
@@ -371,62 +371,62 @@ Public Class frmPreferiti
     ''' Labels are not touched here. Timer1_Tick shows the swapped values on its next tick.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' Swap slots 1 and 2. Slot 2's name and address go into comodo and comodo1 before they are
-        ' overwritten; without that they would be lost. Example: slot 1 holds A and slot 2 holds
-        ' B, so afterwards slot 1 holds B and slot 2 holds A. If a write fails partway, both slots
-        ' can be left holding the same station.
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento2", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo2", "")
+        ' Swap slots 1 and 2. Slot 2's name and address go into comodoElemento and comodoIndirizzo
+        ' before they are overwritten; without that they would be lost. Example: slot 1 holds A and
+        ' slot 2 holds B, so afterwards slot 1 holds B and slot 2 holds A. If a write fails partway,
+        ' both slots can be left holding the same station.
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento2", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo2", "")
 
         ' Name and address move as a pair. If only one of them moved, the dialog (which reads
         ' Indirizzo) and the menus (which read Elemento) would disagree about the slot.
         SaveSetting("SmartTuner", "Preferiti", "Elemento2", GetSetting("SmartTuner", "Preferiti", "Elemento1", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", GetSetting("SmartTuner", "Preferiti", "Indirizzo1", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento1", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo1", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento1", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo1", comodoIndirizzo)
     End Sub
 
     ''' <summary>
     ''' Swap slots 2 and 3. The same read-first order as Button4_Click applies.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento3", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo3", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento3", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo3", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento3", GetSetting("SmartTuner", "Preferiti", "Elemento2", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", GetSetting("SmartTuner", "Preferiti", "Indirizzo2", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento2", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento2", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", comodoIndirizzo)
     End Sub
 
     ''' <summary>
     ''' Swap slots 3 and 4. The same read-first order as Button4_Click applies.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento4", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo4", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento4", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo4", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento4", GetSetting("SmartTuner", "Preferiti", "Elemento3", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", GetSetting("SmartTuner", "Preferiti", "Indirizzo3", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento3", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento3", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", comodoIndirizzo)
     End Sub
 
     ''' <summary>
     ''' Swap slots 4 and 5. The same read-first order as Button4_Click applies.
     ''' </summary>
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento5", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo5", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento5", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo5", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento5", GetSetting("SmartTuner", "Preferiti", "Elemento4", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo5", GetSetting("SmartTuner", "Preferiti", "Indirizzo4", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento4", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento4", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", comodoIndirizzo)
     End Sub
 
     ''' <summary>
@@ -491,51 +491,51 @@ Public Class frmPreferiti
     ''' the designer, so slot 1 never moves up.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento1", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo1", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento1", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo1", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento1", GetSetting("SmartTuner", "Preferiti", "Elemento2", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo1", GetSetting("SmartTuner", "Preferiti", "Indirizzo2", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento2", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento2", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", comodoIndirizzo)
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento2", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo2", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento2", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo2", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento2", GetSetting("SmartTuner", "Preferiti", "Elemento3", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo2", GetSetting("SmartTuner", "Preferiti", "Indirizzo3", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento3", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento3", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", comodoIndirizzo)
 
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento3", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo3", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento3", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo3", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento3", GetSetting("SmartTuner", "Preferiti", "Elemento4", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo3", GetSetting("SmartTuner", "Preferiti", "Indirizzo4", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento4", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento4", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", comodoIndirizzo)
     End Sub
 
     ''' <summary>
     ''' Button17 on slot 5 is disabled in the designer, so slot 5 only moves up.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        comodo = GetSetting("SmartTuner", "Preferiti", "Elemento4", "")
-        comodo1 = GetSetting("SmartTuner", "Preferiti", "Indirizzo4", "")
+        comodoElemento = GetSetting("SmartTuner", "Preferiti", "Elemento4", "")
+        comodoIndirizzo = GetSetting("SmartTuner", "Preferiti", "Indirizzo4", "")
 
         SaveSetting("SmartTuner", "Preferiti", "Elemento4", GetSetting("SmartTuner", "Preferiti", "Elemento5", ""))
         SaveSetting("SmartTuner", "Preferiti", "Indirizzo4", GetSetting("SmartTuner", "Preferiti", "Indirizzo5", ""))
 
-        SaveSetting("SmartTuner", "Preferiti", "Elemento5", comodo)
-        SaveSetting("SmartTuner", "Preferiti", "Indirizzo5", comodo1)
+        SaveSetting("SmartTuner", "Preferiti", "Elemento5", comodoElemento)
+        SaveSetting("SmartTuner", "Preferiti", "Indirizzo5", comodoIndirizzo)
     End Sub
 
     ''' <summary>
